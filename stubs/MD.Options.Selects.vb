@@ -236,10 +236,12 @@ Namespace MD.Options
                 Return m_Picture
             End Get
             Set(ByVal value As String)
-                If value = m_Picture Then Return
+                Dim changed = value <> m_Picture
                 m_Picture = value
                 picPreview.ImageLocation = value
-                RaiseEvent PictureChanged(Me, value)
+                ' Mono keeps a loaded image when ImageLocation is emptied.
+                If value = "" Then picPreview.Image = Nothing
+                If changed Then RaiseEvent PictureChanged(Me, value)
             End Set
         End Property
 
