@@ -15,11 +15,12 @@ Namespace MD.Timing
         Private ReadOnly m_Watch As New Diagnostics.Stopwatch
         Private m_StartTime As TimeSpan
 
+        Private ReadOnly m_MaxTime As TimeSpan
+
         Public Property CountDirection As CountDirectionEnum
-        Public ReadOnly Property MaxTime As TimeSpan
 
         Public Sub New(ByVal MaxTime As TimeSpan)
-            Me.MaxTime = MaxTime
+            m_MaxTime = MaxTime
         End Sub
 
         ''' <summary>
@@ -57,7 +58,7 @@ Namespace MD.Timing
 
         Private ReadOnly Property Limit As TimeSpan
             Get
-                Return If(CountDirection = CountDirectionEnum.Up, MaxTime, TimeSpan.Zero)
+                Return If(CountDirection = CountDirectionEnum.Up, m_MaxTime, TimeSpan.Zero)
             End Get
         End Property
 

@@ -76,7 +76,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Public Event Click As EventHandler
 
-        Public Property Parent As ShapeContainer
+        Friend Property Parent As ShapeContainer
         Public Property Name As String
         Public Property SelectionColor As Color
 
