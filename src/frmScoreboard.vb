@@ -322,8 +322,10 @@ Public Class frmScoreboard
         ' if m_oStretch hasn't been intialized yet method won't crash
         If IsNothing(m_oStretch) = False Then
             m_oStretch.StretchProps()
-            ' Colours, digit type and the highlight are reapplied after every stretch.
+            ' Colours, digit type and the highlight are reapplied after every stretch. Focus does
+            ' not re-enter the focused element, so it is framed again here.
             ApplyOptions()
+            MyHighlight.SelectedElement(ActiveControl, False)
         End If
 
     End Sub

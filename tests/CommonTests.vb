@@ -83,6 +83,10 @@ Public Class CommonTests
             Assert.Same(f.txtMessage, f.ActiveControl)
             Assert.Equal(Rectangle.Inflate(f.txtMessage.Bounds, 3, 3), f.MyHighlight.Bounds)
             Assert.Equal(Color.Orange.ToArgb, f.MyHighlight.BackColor.ToArgb)
+            ' A resize frames the focused element again, where it now stands.
+            f.ClientSize = New Size(f.ClientSize.Width \ 2, f.ClientSize.Height)
+            Assert.True(f.MyHighlight.Visible)
+            Assert.Equal(Rectangle.Inflate(f.txtMessage.Bounds, 3, 3), f.MyHighlight.Bounds)
         End Using
     End Sub
 
