@@ -125,7 +125,7 @@ Public Class frmScoreboard
         picTeamLogoH.ImageLocation = SBOptions.Picture("TeamLogoHome")
         picTeamLogoV.ImageLocation = SBOptions.Picture("TeamLogoVisitor")
 
-        CommonFunctions.SetDigitType(Me, CType(SBOptions.DigitType("DigitType"), LEDTypeEnum))
+        CommonFunctions.SetDigitType(Me, SBOptions.DigitType("DigitType"))
 
         MyHighlight.BackColor = SBOptions.Color("SelectedElement")
         ' Val returns 0 for text that does not start with a number, so "3px" gives 3 and "abc"
